@@ -14,6 +14,10 @@ namespace CSharpTests
     {
         static readonly string log = Path.Combine(Path.GetTempPath(), "tec55-csharp-tests.log");
 
+        /// <summary>The 50-byte test figure that the forms draw, 25 columns by 16 rows.</summary>
+        public const string Figure = "DispGraph 50 25 16 255 192 160 144 136 132 130 129 129 130 132 132 132 132 132 130 129 129 130 132 136 144 160 192 255 " +
+            "255 3 5 9 17 33 65 129 1 1 1 1 1 1 1 1 1 129 65 33 17 9 5 3 255";
+
         static Keyboard()
         {
             Environment.SetEnvironmentVariable("TEC55_LOG", log);
@@ -45,6 +49,28 @@ namespace CSharpTests
                 if (c is TabPage page)
                     ((TabControl)page.Parent).SelectedTab = page;
             return control;
+        }
+
+        /// <summary>Runs the action, closes the message box it shows and returns its caption.</summary>
+        public static string Message(Action action)
+        {
+            string caption = null;
+            using (var timer = new Timer { Interval = 50 })
+            {
+                timer.Tick += (sender, e) =>
+                {
+                    foreach (Form open in Application.OpenForms)
+                        if (open.Modal)
+                        {
+                            caption = open.Text;
+                            open.Close();
+                            return;
+                        }
+                };
+                timer.Start();
+                action();
+            }
+            return caption;
         }
     }
 }
