@@ -32,7 +32,7 @@ Public Class Formtec55
         CarRet()
     End Sub
     Private Sub btenviatexto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btenviatexto.Click
-        Str(tbenviartexto.Text)
+        DispStr(tbenviartexto.Text)
     End Sub
     Private Sub btposicaoxy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btposicaoxy.Click
         ' Int converts the text to a number and rounds down: "2.7" gives 2 and "-2.5" gives -3.

@@ -23,7 +23,7 @@ Module dlltec55
     Declare Sub CarRet Lib "tec55.dll" ()
     Declare Sub BackSpace Lib "tec55.dll" ()
     Declare Sub DispCh Lib "tec55.dll" (ByVal ch As Byte)
-    Declare Sub DispStr Lib "tec55.dll" (ByVal str As Byte)
+    Declare Sub DispStr Lib "tec55.dll" (ByVal str As String)
     ''' <summary>
     ''' A ByRef Byte carries only an address, so qtdBytes is the only length the driver receives.
     ''' </summary>

@@ -4,7 +4,8 @@ Imports System.Windows.Forms
 Imports Exemplo_TEC55
 
 ''' <summary>
-''' Reads the keyboard stand-in's log and opens Formtec55 as the program's start does.
+''' Reads the keyboard stand-in's log, opens Formtec55 as the program's start does and finds
+''' its controls.
 ''' </summary>
 Module Keyboard
 
@@ -17,6 +18,17 @@ Module Keyboard
 
     Function Lines() As String()
         Return File.ReadAllLines(LogFile)
+    End Function
+
+    ''' <summary>Finds a control by its designer name and brings its tab to the front.</summary>
+    Function Find(Of T As Control)(form As Form, name As String) As T
+        Dim found = CType(form.Controls.Find(name, True)(0), T)
+        Dim parent As Control = found
+        While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+            parent = parent.Parent
+        End While
+        Return found
     End Function
 
     ''' <summary>
