@@ -1,7 +1,6 @@
 using System;
 using System.Drawing;
 using System.IO;
-using System.Reflection;
 using System.Windows.Forms;
 using Programa_Exemplo55;
 using Xunit;
@@ -112,9 +111,7 @@ namespace CSharpTests
         [Fact]
         public void ContrastSliderSendsItsValue()
         {
-            var slider = Keyboard.Find<TrackBar>(Keyboard.Shown(form), "trackBar1");
-            slider.Value = 9;
-            typeof(TrackBar).GetMethod("OnScroll", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(slider, new object[] { EventArgs.Empty });
+            Keyboard.Scroll(Keyboard.Find<TrackBar>(Keyboard.Shown(form), "trackBar1"), 9);
             Assert.Equal(new[] { "Contraste 9" }, Keyboard.Lines());
         }
 

@@ -1,5 +1,6 @@
 using System;
 using System.IO;
+using System.Reflection;
 using System.Windows.Forms;
 using Xunit;
 
@@ -30,7 +31,7 @@ namespace CSharpTests
 
         public static string[] Lines()
         {
-            return File.Exists(log) ? File.ReadAllLines(log) : new string[0];
+            return File.ReadAllLines(log);
         }
 
         /// <summary>Shows the form and empties the log of its opening calls.</summary>
@@ -49,6 +50,13 @@ namespace CSharpTests
                 if (c is TabPage page)
                     ((TabControl)page.Parent).SelectedTab = page;
             return control;
+        }
+
+        /// <summary>Moves the slider to the value and raises Scroll, as a user's move does.</summary>
+        public static void Scroll(TrackBar slider, int value)
+        {
+            slider.Value = value;
+            typeof(TrackBar).GetMethod("OnScroll", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(slider, new object[] { EventArgs.Empty });
         }
 
         /// <summary>Runs the action, closes the message box it shows and returns its caption.</summary>

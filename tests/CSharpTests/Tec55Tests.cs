@@ -1,5 +1,4 @@
 using System;
-using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
 using TEC55CSharp;
@@ -95,9 +94,7 @@ namespace CSharpTests
         [Fact]
         public void ContrastSliderSendsAndShowsItsValue()
         {
-            var slider = Keyboard.Find<TrackBar>(Keyboard.Shown(form), "trbContraste");
-            slider.Value = 6;
-            typeof(TrackBar).GetMethod("OnScroll", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(slider, new object[] { EventArgs.Empty });
+            Keyboard.Scroll(Keyboard.Find<TrackBar>(Keyboard.Shown(form), "trbContraste"), 6);
             Assert.Equal(new[] { "Contraste 6" }, Keyboard.Lines());
             Assert.Equal("6", Keyboard.Find<Label>(form, "lbContraste").Text);
         }
