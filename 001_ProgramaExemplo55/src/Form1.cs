@@ -182,15 +182,17 @@ namespace Programa_Exemplo55
             }
             else
             {
-                Bitmap imagem = new Bitmap(pictureBox1.Image);
-                int faixas = (imagem.Height + 7) / 8;
-                char[] dados = new char[imagem.Width * faixas];
-                for (int y = 0; y < imagem.Height; y++)
-                    for (int x = 0; x < imagem.Width; x++)
-                        if (imagem.GetPixel(x, y).GetBrightness() < 0.5f)
-                            dados[(y / 8) * imagem.Width + x] |= (char)(128 >> (y % 8));
+                using (Bitmap imagem = new Bitmap(pictureBox1.Image))
+                {
+                    int faixas = (imagem.Height + 7) / 8;
+                    char[] dados = new char[imagem.Width * faixas];
+                    for (int y = 0; y < imagem.Height; y++)
+                        for (int x = 0; x < imagem.Width; x++)
+                            if (imagem.GetPixel(x, y).GetBrightness() < 0.5f)
+                                dados[(y / 8) * imagem.Width + x] |= (char)(128 >> (y % 8));
 
-                DllConnection.DispGraph(dados.Length, dados, imagem.Width, imagem.Height);
+                    DllConnection.DispGraph(dados.Length, dados, imagem.Width, imagem.Height);
+                }
             }
         }
 
