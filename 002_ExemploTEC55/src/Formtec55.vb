@@ -45,7 +45,7 @@ Public Class Formtec55
     ''' </summary>
     Private Sub cbecodisplay_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbecodisplay.CheckedChanged
         If cbecodisplay.Checked = True Then
-            SetEcho(1, 0)
+            SetEcho(1, IIf(cbsenha.Checked, 1, 0))
         Else
             SetEcho(0, 0)
         End If
@@ -73,9 +73,8 @@ Public Class Formtec55
         If cbsenha.Checked = True Then
             SetEcho(1, 1)
         Else
-            ' Echo and password share SetEcho. Unchecking either box sends (0, 0), which turns the
-            ' other's mode off while its box stays checked.
-            SetEcho(0, 0)
+            ' Echo and password share SetEcho: echo keeps the state of its own box.
+            SetEcho(IIf(cbecodisplay.Checked, 1, 0), 0)
         End If
     End Sub
     Private Sub btdesenhardisplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btdesenhardisplay.Click

@@ -33,6 +33,6 @@ Module dlltec55
     Declare Sub SetCursorON Lib "tec55.dll" (ByVal OnOff As Integer)
     Declare Sub SetFontExtendida Lib "tec55.dll" (ByVal OnOff As Integer)
     Declare Sub SetEcho Lib "tec55.dll" (ByVal OnOff As Integer, ByVal OnOffSenha As Integer)
-    Declare Sub Sleep Lib "kernel32" (ByVal DwMilliseconds As Long)
+    Declare Sub Sleep Lib "kernel32" (ByVal DwMilliseconds As Integer)
 
 End Module
