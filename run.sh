@@ -5,7 +5,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 mkdir -p stubs/build
 gcc -shared -fPIC -o stubs/build/libtec55.so stubs/tec55.c
-gcc -shared -fPIC -DWIDE_TEXT -o stubs/build/libTEC-55.so stubs/tec55.c
+gcc -shared -fPIC -o stubs/build/libTEC-55.so stubs/tec55.c
 export LD_LIBRARY_PATH="$PWD/stubs/build${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 case "${1:-}" in
   test) exec xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" dotnet test TEC55.slnx ;;

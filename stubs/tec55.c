@@ -2,10 +2,9 @@
  * Stand-in for the keyboard's driver DLL (tec55.dll / TEC-55.dll), a Windows DLL for a device
  * that can't be had here. It drives no keyboard: each call appends one line to the file named by
  * TEC55_LOG, or to standard output when that is unset, with the function's name and its arguments
- * as received. Built as libtec55.so for Visual Basic's 8-bit text and, with WIDE_TEXT, as
- * libTEC-55.so for C#'s UTF-16 text.
+ * as received. Built as libtec55.so for Visual Basic and as libTEC-55.so for C#; both send
+ * DispStr its text as 8-bit characters.
  */
-#include <iconv.h>
 #include <stdarg.h>
 #include <stdio.h>
 #include <stdlib.h>
@@ -61,20 +60,4 @@ void DispGraph(int count, const unsigned char *bytes, int x, int y)
     logline("%s", line);
 }
 
-#ifdef WIDE_TEXT
-/* C# sends UTF-16 code units up to a 0; the line gets them as UTF-8. */
-void DispStr(const unsigned short *text)
-{
-    char line[16 * 1024], *in = (char *)text, *out = line;
-    size_t inleft = 0, outleft = sizeof line - 1;
-    iconv_t utf8 = iconv_open("UTF-8", "UTF-16LE");
-    while (text[inleft / 2])
-        inleft += 2;
-    iconv(utf8, &in, &inleft, &out, &outleft);
-    iconv_close(utf8);
-    *out = 0;
-    logline("DispStr %s", line);
-}
-#else
 void DispStr(const char *text) { logline("DispStr %s", text); }
-#endif

@@ -1,6 +1,7 @@
 using System;
 using System.IO;
 using System.Reflection;
+using System.Text;
 using System.Windows.Forms;
 using Xunit;
 
@@ -29,9 +30,10 @@ namespace CSharpTests
             File.WriteAllText(log, "");
         }
 
+        /// <summary>C# sends the display one byte a character, so the log is read as Latin-1.</summary>
         public static string[] Lines()
         {
-            return File.ReadAllLines(log);
+            return File.ReadAllLines(log, Encoding.GetEncoding("ISO-8859-1"));
         }
 
         /// <summary>Shows the form and empties the log of its opening calls.</summary>

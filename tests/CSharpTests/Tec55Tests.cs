@@ -47,6 +47,13 @@ namespace CSharpTests
         }
 
         [Fact]
+        public void ClosingTheWindowClosesTheKeyboard()
+        {
+            Keyboard.Shown(form).Close();
+            Assert.Equal(new[] { "CloseTec55" }, Keyboard.Lines());
+        }
+
+        [Fact]
         public void SairClosesTheKeyboardAndEndsTheProgram()
         {
             // Application.Exit ends the message loop of the thread it runs on, so the program's
@@ -66,7 +73,8 @@ namespace CSharpTests
             program.SetApartmentState(ApartmentState.STA);
             program.Start();
             Assert.True(program.Join(10000));
-            Assert.Equal(new[] { "CloseTec55" }, Keyboard.Lines());
+            // Sair closes the keyboard, and the form closes it again when it is disposed.
+            Assert.Equal(new[] { "CloseTec55", "CloseTec55" }, Keyboard.Lines());
         }
 
         [Theory]

@@ -54,11 +54,7 @@ namespace TEC55CSharp
         [DllImport("TEC-55.dll")]
         public static extern void DispChar(char ch);
 
-        /// <summary>
-        /// CharSet.Unicode sends each char as two UTF-16 bytes. The other char imports here use the
-        /// default marshaling.
-        /// </summary>
-        [DllImport("TEC-55.dll", CharSet = CharSet.Unicode)]
+        [DllImport("TEC-55.dll")]
         public static extern void DispStr(char[] txt);
         /// <summary>
         /// num_bytes is the entry count of dados; the form passes 50 with a 50-entry array. x and y

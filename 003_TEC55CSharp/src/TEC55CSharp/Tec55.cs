@@ -38,7 +38,8 @@ namespace TEC55CSharp
         private System.Windows.Forms.PictureBox pictureBox1;
 
         /// <summary>
-        /// All DLL work happens on this form. CloseTec55 is called only from the Sair button.
+        /// All DLL work happens on this form. CloseTec55 is called from the Sair button and again
+        /// when the form is disposed, however it was closed.
         /// </summary>
         public Tec55()
         {
@@ -69,6 +70,9 @@ namespace TEC55CSharp
                 components.Dispose();
 
             }
+            // Dispose can run more than once; the device is closed on the first.
+            if ((disposing) && (!IsDisposed))
+                DllConnection.CloseTec55();
 
             base.Dispose(disposing);
         }
