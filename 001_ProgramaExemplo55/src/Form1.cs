@@ -40,9 +40,20 @@ namespace Programa_Exemplo55
             if (openFileDialog1.ShowDialog() == DialogResult.OK)               
             {
 
-              // Image.FromFile keeps the chosen file open for as long as the image lives, and
-              // throws OutOfMemoryException when the file is not a readable image.
-              pictureBox1.Image = Image.FromFile(openFileDialog1.FileName);
+              // Image.FromFile keeps the chosen file open for as long as the image lives, so the
+              // picture it replaces is disposed; a file that is not a readable image throws
+              // OutOfMemoryException and leaves the current picture.
+              try
+              {
+                  Image anterior = pictureBox1.Image;
+                  pictureBox1.Image = Image.FromFile(openFileDialog1.FileName);
+                  if (anterior != null)
+                      anterior.Dispose();
+              }
+              catch (OutOfMemoryException)
+              {
+                  MessageBox.Show("Favor escolher uma imagem válida!!", "Erro");
+              }
 
             }
 	}

@@ -1,6 +1,7 @@
 using System;
 using System.Drawing;
 using System.IO;
+using System.Reflection;
 using System.Windows.Forms;
 using Programa_Exemplo55;
 using Xunit;
@@ -120,7 +121,7 @@ namespace CSharpTests
         {
             // 10 columns by 10 rows: a dark top row, a dark left column and one dark pixel at
             // column 9, row 9; the second band holds rows 8 and 9 in its two high bits.
-            string file = Path.Combine(Path.GetTempPath(), "tec55-picture.png");
+            string file = Path.Combine(Pictures, "picture");
             using (var picture = new Bitmap(10, 10))
             {
                 using (var g = Graphics.FromImage(picture))
@@ -133,12 +134,32 @@ namespace CSharpTests
                 picture.SetPixel(9, 9, Color.Black);
                 picture.Save(file);
             }
-            // btnCarregar's dialog can't be answered here, so the picture is loaded as it loads it.
-            var box = Keyboard.Find<PictureBox>(Keyboard.Shown(form), "pictureBox1");
-            box.Image = Image.FromFile(file);
+            Choose(file);
             Keyboard.Find<Button>(form, "btnEnviar").PerformClick();
-            box.Image.Dispose();
+            Keyboard.Find<PictureBox>(form, "pictureBox1").Image.Dispose();
             Assert.Equal(new[] { "DispGraph 20 10 10 255 128 128 128 128 128 128 128 128 128 192 0 0 0 0 0 0 0 0 64" }, Keyboard.Lines());
+        }
+
+        [Fact]
+        public void CarregarShowsAMessageForAFileThatIsNoPicture()
+        {
+            string file = Path.Combine(Pictures, "text");
+            File.WriteAllText(file, "Tec 55");
+            Assert.Equal("Erro", Choose(file));
+            Assert.Null(Keyboard.Find<PictureBox>(form, "pictureBox1").Image);
+        }
+
+        // Mono's file dialog makes thumbnails of the .png files it lists on a thread that can
+        // deadlock its Open button, so the files it is given here have no extension.
+        static readonly string Pictures = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "tec55-pictures")).FullName;
+
+        /// <summary>Clicks Carregar and picks the file in its dialog; returns the last dialog's caption.</summary>
+        string Choose(string file)
+        {
+            var carregar = Keyboard.Find<Button>(Keyboard.Shown(form), "btnCarregar");
+            var dialog = (OpenFileDialog)typeof(Form1).GetField("openFileDialog1", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(form);
+            dialog.FileName = file;
+            return Keyboard.Message(carregar.PerformClick);
         }
 
         [Fact]

@@ -61,7 +61,10 @@ namespace CSharpTests
             typeof(TrackBar).GetMethod("OnScroll", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(slider, new object[] { EventArgs.Empty });
         }
 
-        /// <summary>Runs the action, closes the message box it shows and returns its caption.</summary>
+        /// <summary>
+        /// Runs the action, answers each dialog it shows with its default button, or closes it when
+        /// it has none, and returns the last one's caption.
+        /// </summary>
         public static string Message(Action action)
         {
             string caption = null;
@@ -73,7 +76,10 @@ namespace CSharpTests
                         if (open.Modal)
                         {
                             caption = open.Text;
-                            open.Close();
+                            if (open.AcceptButton != null)
+                                open.AcceptButton.PerformClick();
+                            else
+                                open.Close();
                             return;
                         }
                 };
