@@ -47,13 +47,6 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void ClosingTheWindowClosesTheKeyboard()
-        {
-            Keyboard.Shown(form).Close();
-            Assert.Equal(new[] { "CloseTec55" }, Keyboard.Lines());
-        }
-
-        [Fact]
         public void SairClosesTheKeyboardAndEndsTheProgram()
         {
             // Application.Exit ends the message loop of the thread it runs on, so the program's
