@@ -28,7 +28,7 @@ Module dlltec55
     ''' A ByRef Byte carries only an address, so qtdBytes is the only length the driver receives.
     ''' </summary>
     Declare Sub DispGraph Lib "tec55.dll" (ByVal qtdBytes As Integer, ByRef bytes As Byte, ByVal TamX As Integer, ByVal TamY As Integer)
-    Declare Sub GoToXY Lib "tec55.dll" (ByVal lin As Integer, ByValcol As Integer)
+    Declare Sub GoToXY Lib "tec55.dll" (ByVal lin As Integer, ByVal col As Integer)
     Declare Sub Contraste Lib "tec55.dll" (ByVal valor As Integer)
     Declare Sub SetCursorON Lib "tec55.dll" (ByVal OnOff As Integer)
     Declare Sub SetFontExtendida Lib "tec55.dll" (ByVal OnOff As Integer)
