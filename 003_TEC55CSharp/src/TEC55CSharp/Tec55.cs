@@ -560,8 +560,7 @@ namespace TEC55CSharp
             // Minimum and Maximum are never set, so the TrackBar keeps its defaults and sends 0 to
             // 10. Scroll fires only on user moves, so the label stays blank until the first one.
             DllConnection.Contraste(trbContraste.Value);
-            int Cont = Convert.ToInt32(trbContraste.Value);
-            lbContraste.Text = Convert.ToString(Cont);
+            lbContraste.Text = Convert.ToString(trbContraste.Value);
         }
 
         private void btDesenharDisplay_Click(object sender, EventArgs e)
